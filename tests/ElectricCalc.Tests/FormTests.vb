@@ -1,0 +1,89 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each job as a user reaches it: the menu Form3 opens a calculator, whose fields are typed in
+''' and whose button is clicked.
+''' </summary>
+Public Class FormTests
+
+    Private Shared Function Menu() As Form3
+        System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.InvariantCulture
+        Dim main = Global.ElectricCalc.My.MyProject.Forms.Form3
+        main.Show()
+        Return main
+    End Function
+
+    <Fact>
+    Public Sub CapacitorBankShowsKvarAndCloses()
+        Menu().bt_cap.PerformClick()
+        Dim form = Global.ElectricCalc.My.MyProject.Forms.Form1
+        form.potativa.Text = "10000"
+        form.fpatual.Text = "0.8"
+        form.fpdesejado.Text = "0.95"
+        form.bt_calcular.PerformClick()
+        Assert.Equal("4.21", form.capdif.Text)
+        form.Button1.PerformClick()
+        Assert.False(form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CapacitorBankWithEmptyFieldThrowsAndShowsNothing()
+        Menu().bt_cap.PerformClick()
+        Dim form = Global.ElectricCalc.My.MyProject.Forms.Form1
+        form.potativa.Text = ""
+        form.fpatual.Text = "0.8"
+        form.fpdesejado.Text = "0.95"
+        Dim shown = form.capdif.Text
+        Assert.Throws(Of InvalidCastException)(Sub() form.bt_calcular.PerformClick())
+        Assert.Equal(shown, form.capdif.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TransformerShowsVoltageAndCurrents()
+        Menu().bt_transf.PerformClick()
+        Dim form = Global.ElectricCalc.My.MyProject.Forms.Form2
+        form.pottransf.Text = "75"
+        form.tensaoff.Text = "380"
+        form.bt_calcular.PerformClick()
+        Assert.Equal("219", form.tensaofn.Text)
+        Assert.Equal("114.2", form.corrente1.Text)
+        Assert.Equal("114.0", form.corrente2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CapacitorCurrentShowsAmperes()
+        Menu().Button1.PerformClick()
+        Dim form = Global.ElectricCalc.My.MyProject.Forms.Form5
+        form.potreativa.Text = "100"
+        form.vff.Text = "380"
+        form.Button1.PerformClick()
+        Assert.Equal("151.9", form.inc.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TransformerRatioShowsBothKinds()
+        Menu().Button2.PerformClick()
+        Dim form = Global.ElectricCalc.My.MyProject.Forms.Form6
+        form.vp.Text = "13800"
+        form.vs.Text = "220"
+        form.Button1.PerformClick()
+        Assert.Equal("108.647", form.rtp.Text)
+        form.vp2.Text = "13800"
+        form.vs2.Text = "220"
+        form.Button3.PerformClick()
+        Assert.Equal("62.727", form.rtp2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CreditsOpenHideAndShowTheSameWindowAgain()
+        Dim main = Menu()
+        main.bt_cred.PerformClick()
+        Dim form = Global.ElectricCalc.My.MyProject.Forms.Form4
+        Assert.True(form.Visible)
+        form.Button1.PerformClick()
+        Assert.False(form.Visible)
+        main.bt_cred.PerformClick()
+        Assert.Same(form, Global.ElectricCalc.My.MyProject.Forms.Form4)
+        Assert.True(form.Visible)
+    End Sub
+End Class
