@@ -12,13 +12,17 @@ Public Class Form1
 
     ''' <summary>
     ''' Watts in, kVAR out: 10000 W from PF 0.8 to 0.95 gives 10000*(0.75-0.329)/1000 = 4.21. Empty
-    ''' or non-numeric text throws, and a PF above 1 gives NaN.
+    ''' or non-numeric text brings a message, and a PF above 1 gives NaN.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles bt_calcular.Click
 
         'Faz o cálculo do capacitor caso o usuário inserir os valores nos textos
-        capacitor = CDbl(potativa.Text) * ((Math.Tan(Math.Acos(CDbl(fpatual.Text))) - Math.Tan(Math.Acos(CDbl(fpdesejado.Text)))) / (1000))
-        capdif.Text = String.Format("{0:N2}", capacitor)
+        Try
+            capacitor = CDbl(potativa.Text) * ((Math.Tan(Math.Acos(CDbl(fpatual.Text))) - Math.Tan(Math.Acos(CDbl(fpdesejado.Text)))) / (1000))
+            capdif.Text = String.Format("{0:N2}", capacitor)
+        Catch ex As InvalidCastException
+            MsgBox("Preencha os campos com números.")
+        End Try
     End Sub
 
     Private Sub bt_end_Click(sender As Object, e As EventArgs)

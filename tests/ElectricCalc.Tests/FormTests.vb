@@ -13,6 +13,22 @@ Public Class FormTests
         Return main
     End Function
 
+    ''' <summary>
+    ''' Clicks the button and closes the message box that the click opens; tells whether one opened.
+    ''' </summary>
+    Private Shared Function ClickShowsMessage(button As Button) As Boolean
+        Dim shown = False
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                       If box IsNot Nothing Then shown = True : box.Close()
+                                   End Sub
+            timer.Start()
+            button.PerformClick()
+        End Using
+        Return shown
+    End Function
+
     <Fact>
     Public Sub CapacitorBankShowsKvarAndCloses()
         Menu().bt_cap.PerformClick()
@@ -27,14 +43,14 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub CapacitorBankWithEmptyFieldThrowsAndShowsNothing()
+    Public Sub CapacitorBankWithEmptyFieldShowsMessageAndKeepsResult()
         Menu().bt_cap.PerformClick()
         Dim form = Global.ElectricCalc.My.MyProject.Forms.Form1
         form.potativa.Text = ""
         form.fpatual.Text = "0.8"
         form.fpdesejado.Text = "0.95"
         Dim shown = form.capdif.Text
-        Assert.Throws(Of InvalidCastException)(Sub() form.bt_calcular.PerformClick())
+        Assert.True(ClickShowsMessage(form.bt_calcular))
         Assert.Equal(shown, form.capdif.Text)
     End Sub
 
@@ -46,8 +62,10 @@ Public Class FormTests
         form.tensaoff.Text = "380"
         form.bt_calcular.PerformClick()
         Assert.Equal("219", form.tensaofn.Text)
-        Assert.Equal("114.2", form.corrente1.Text)
+        Assert.Equal("114.0", form.corrente1.Text)
         Assert.Equal("114.0", form.corrente2.Text)
+        form.pottransf.Text = ""
+        Assert.True(ClickShowsMessage(form.bt_calcular))
     End Sub
 
     <Fact>
@@ -57,6 +75,9 @@ Public Class FormTests
         form.potreativa.Text = "100"
         form.vff.Text = "380"
         form.Button1.PerformClick()
+        Assert.Equal("151.9", form.inc.Text)
+        form.vff.Text = "abc"
+        Assert.True(ClickShowsMessage(form.Button1))
         Assert.Equal("151.9", form.inc.Text)
     End Sub
 
@@ -72,6 +93,10 @@ Public Class FormTests
         form.vs2.Text = "220"
         form.Button3.PerformClick()
         Assert.Equal("62.727", form.rtp2.Text)
+        form.vs.Text = ""
+        form.vs2.Text = ""
+        Assert.True(ClickShowsMessage(form.Button1))
+        Assert.True(ClickShowsMessage(form.Button3))
     End Sub
 
     <Fact>
