@@ -14,7 +14,7 @@ Public Class Form1
     ''' Watts in, kVAR out: 10000 W from PF 0.8 to 0.95 gives 10000*(0.75-0.329)/1000 = 4.21. Empty
     ''' or non-numeric text brings a message, and a PF above 1 gives NaN.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles bt_calcular.Click
+    Private Sub bt_calcular_Click(sender As Object, e As EventArgs) Handles bt_calcular.Click
 
         'Faz o cálculo do capacitor caso o usuário inserir os valores nos textos
         Try
@@ -29,7 +29,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'Fechar a calculadora
         Me.Hide()
     End Sub

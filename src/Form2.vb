@@ -19,7 +19,7 @@ Public Class Form2
         End
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Hide()
     End Sub
 End Class
